@@ -11,8 +11,12 @@ Public Class TablesDivisionTests
         Return form
     End Function
 
+    Private Shared Function Tabs(form As TablesDivision) As TabControl
+        Return CType(form.Controls(0), TabControl)
+    End Function
+
     Private Shared Function Page(form As TablesDivision, index As Integer) As TabPage
-        Return CType(form.Controls(0), TabControl).TabPages(index)
+        Return Tabs(form).TabPages(index)
     End Function
 
     Private Shared Function Facts(page As TabPage) As RichTextBox()
@@ -43,7 +47,7 @@ Public Class TablesDivisionTests
     <Fact>
     Public Sub EachTabShowsItsDivisionTableInOrder()
         Using form As New TablesDivision()
-            Assert.Equal(10, CType(form.Controls(0), TabControl).TabPages.Count)
+            Assert.Equal(10, Tabs(form).TabPages.Count)
             For table As Integer = 1 To 10
                 Dim n As Integer = table
                 Assert.Equal(": " & n, Page(form, n - 1).Text)
@@ -57,7 +61,7 @@ Public Class TablesDivisionTests
     Public Sub DrawnTabsColourDigitsByPlaceValueOnEveryPage()
         Using form As TablesDivision = ShownForm()
             Dim box As RichTextBox = Facts(Page(form, 9)).Last()
-            Assert.Equal(0, CType(form.Controls(0), TabControl).SelectedIndex)
+            Assert.Equal(0, Tabs(form).SelectedIndex)
             Assert.Equal("1=Green 0=Red 0=Blue :=Black 1=Red 0=Blue ==Black 1=Red 0=Blue", Colours(box))
         End Using
     End Sub
