@@ -70,7 +70,7 @@ Public Class TablesDivision
 
     Private Sub TablesSoustraction_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim screenWidth As Double = Screen.PrimaryScreen.WorkingArea.Width
-        Dim screenHeight As Double = Screen.PrimaryScreen.WorkingArea.Height
+        Dim screenHeight As Double = Screen.PrimaryScreen.WorkingArea.Bottom
         Me.Left = 2
         ' The window's bottom edge meets the bottom of the primary screen's working area.
         Me.Top = screenHeight - Me.Height

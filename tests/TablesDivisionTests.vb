@@ -3,6 +3,13 @@
 
 Public Class TablesDivisionTests
 
+    ' A 40-pixel panel across the top of the 1024x768 screen, as a window manager announces it on the root
+    ' window; Mono takes the working area from there where the X server has no Xinerama (the README's command).
+    Shared Sub New()
+        Diagnostics.Process.Start("xprop", "-root -f _NET_CURRENT_DESKTOP 32c -set _NET_CURRENT_DESKTOP 0").WaitForExit()
+        Diagnostics.Process.Start("xprop", "-root -f _NET_WORKAREA 32cccc -set _NET_WORKAREA 0,40,1024,728").WaitForExit()
+    End Sub
+
     Private Shared Function ShownForm() As TablesDivision
         Dim form As New TablesDivision()
         form.Show()
@@ -40,7 +47,8 @@ Public Class TablesDivisionTests
     Public Sub LoadPlacesWindowAtLeftOnBottomOfWorkingArea()
         Using form As TablesDivision = ShownForm()
             Assert.Equal(2, form.Left)
-            Assert.Equal(Screen.PrimaryScreen.WorkingArea.Height - form.Height, form.Top)
+            Assert.Equal(40, Screen.PrimaryScreen.WorkingArea.Top)
+            Assert.Equal(Screen.PrimaryScreen.WorkingArea.Bottom, form.Top + form.Height)
         End Using
     End Sub
 
