@@ -68,7 +68,7 @@ Public Class TablesDivision
     End Sub
 
 
-    Private Sub TablesSoustraction_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub TablesDivision_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim screenWidth As Double = Screen.PrimaryScreen.WorkingArea.Width
         Dim screenHeight As Double = Screen.PrimaryScreen.WorkingArea.Bottom
         Me.Left = 2
