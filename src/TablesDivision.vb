@@ -12,12 +12,12 @@ Public Class TablesDivision
         index1 = e.Index
         Dim g As Graphics = e.Graphics
         Dim s As String = ctlTab.TabPages(e.Index).Text
-        Dim TextMidPoint As SizeF = g.MeasureString(s, ctlTab.Font)
+        Dim textSize As SizeF = g.MeasureString(s, ctlTab.Font)
 
         Dim txtx, txty As Integer
 
         txtx = e.Bounds.Left + 6
-        txty = e.Bounds.Top + (e.Bounds.Height - TextMidPoint.Height) / 2
+        txty = e.Bounds.Top + (e.Bounds.Height - textSize.Height) / 2
 
         g.DrawString(s, ctlTab.Font, Brushes.Black, txtx, txty)
 
