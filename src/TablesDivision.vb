@@ -21,42 +21,42 @@ Public Class TablesDivision
 
         g.DrawString(s, ctlTab.Font, Brushes.Black, txtx, txty)
 
-        Dim RichTextBox As RichTextBox
+        Dim factBox As RichTextBox
 
         For Each c As Control In ctlTab.TabPages(e.Index).Controls
 
             If TypeOf c Is RichTextBox Then
-                RichTextBox = CType(c, RichTextBox)
+                factBox = CType(c, RichTextBox)
 
                 Dim indexp, i, cp As Integer
                 Dim space As Char = Chr(32)
 
-                indexp = RichTextBox.Find(":", RichTextBoxFinds.None)
+                indexp = factBox.Find(":", RichTextBoxFinds.None)
                 If indexp >= 0 Then
-                    RichTextBox.Select(indexp, 1)
-                    RichTextBox.SelectionColor = Color.Black
+                    factBox.Select(indexp, 1)
+                    factBox.SelectionColor = Color.Black
                 End If
 
-                indexp = RichTextBox.Find("=", RichTextBoxFinds.None)
+                indexp = factBox.Find("=", RichTextBoxFinds.None)
                 If indexp >= 0 Then
-                    RichTextBox.Select(indexp, 1)
-                    RichTextBox.SelectionColor = Color.Black
+                    factBox.Select(indexp, 1)
+                    factBox.SelectionColor = Color.Black
                 End If
                 ' Offsets assume exactly one space between tokens. In "20 : 2 = 10", the tokens
                 ' start at 0, 3, 5, 7 and 9.
-                Dim texte As String() = RichTextBox.Text.Split(space)
+                Dim texte As String() = factBox.Text.Split(space)
                 cp = 0
                 For i = 0 To UBound(texte)
                     ' For a two-digit number, only its first digit turns red.
                     If Len(texte(i)) = 2 Then
-                        RichTextBox.Select(cp, 1)
-                        RichTextBox.SelectionColor = Color.Red
+                        factBox.Select(cp, 1)
+                        factBox.SelectionColor = Color.Red
                         cp = cp + 3
                     ElseIf Len(texte(i)) = 3 Then
-                        RichTextBox.Select(cp, 1)
-                        RichTextBox.SelectionColor = Color.Green
-                        RichTextBox.Select(cp + 1, 1)
-                        RichTextBox.SelectionColor = Color.Red
+                        factBox.Select(cp, 1)
+                        factBox.SelectionColor = Color.Green
+                        factBox.Select(cp + 1, 1)
+                        factBox.SelectionColor = Color.Red
                         cp = cp + 4
                     Else
                         cp = cp + 2
