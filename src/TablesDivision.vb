@@ -1,7 +1,4 @@
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
-
 Public Class TablesDivision
-    Dim index1 As Integer
     Dim ctlTab As TabControl
     ''' <summary>
     ''' Owner-drawn tab handler. It also recolours every RichTextBox on that tab's page, so the
@@ -9,7 +6,6 @@ Public Class TablesDivision
     ''' </summary>
     Private Sub TabControl1_DrawItem(sender As Object, e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl1.DrawItem
         ctlTab = CType(sender, TabControl)
-        index1 = e.Index
         Dim g As Graphics = e.Graphics
         Dim s As String = ctlTab.TabPages(e.Index).Text
         Dim textSize As SizeF = g.MeasureString(s, ctlTab.Font)
@@ -69,7 +65,6 @@ Public Class TablesDivision
 
 
     Private Sub TablesDivision_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim screenWidth As Double = Screen.PrimaryScreen.WorkingArea.Width
         Dim screenHeight As Double = Screen.PrimaryScreen.WorkingArea.Bottom
         Me.Left = 2
         ' The window's bottom edge meets the bottom of the primary screen's working area.
