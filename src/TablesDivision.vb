@@ -65,10 +65,10 @@ Public Class TablesDivision
 
 
     Private Sub TablesDivision_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim screenHeight As Double = Screen.PrimaryScreen.WorkingArea.Bottom
+        Dim workingAreaBottom As Integer = Screen.PrimaryScreen.WorkingArea.Bottom
         Me.Left = 2
         ' The window's bottom edge meets the bottom of the primary screen's working area.
-        Me.Top = screenHeight - Me.Height
+        Me.Top = workingAreaBottom - Me.Height
     End Sub
 
 
